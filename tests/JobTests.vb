@@ -60,10 +60,11 @@ Public Class JobTests
         Keys("End", "BackSpace", page)
     End Sub
 
-    Private Function TiffPages() As Image
+    ' Checks that the TIFF holds all three pages and returns the size of the first.
+    Private Function TiffPageSize() As Size
         Using image As Image = Image.FromFile(Tiff)
             Assert.Equal(3, image.GetFrameCount(Imaging.FrameDimension.Page))
-            Return New Bitmap(image)
+            Return image.Size
         End Using
     End Function
 
@@ -81,7 +82,7 @@ Public Class JobTests
         Click("出力")
         Click("戻る")
         Assert.Equal(0, ExitCode())
-        Assert.Equal(New Size(300, 300), TiffPages().Size)
+        Assert.Equal(New Size(300, 300), TiffPageSize())
     End Sub
 
     <Fact>
@@ -117,14 +118,14 @@ Public Class JobTests
     Public Sub TwoArgumentsWriteEveryPageAt150DpiAndExitWithOne()
         Start(Pdf, Tiff)
         Assert.Equal(1, ExitCode())
-        Assert.Equal(New Size(300, 300), TiffPages().Size)
+        Assert.Equal(New Size(300, 300), TiffPageSize())
     End Sub
 
     <Fact>
     Public Sub FurtherArgumentsGoToTheRendererAndOverrideTheStandardSettings()
         Start(Pdf, Tiff, "-r72")
         Assert.Equal(1, ExitCode())
-        Assert.Equal(New Size(144, 144), TiffPages().Size)
+        Assert.Equal(New Size(144, 144), TiffPageSize())
     End Sub
 
 End Class
