@@ -107,8 +107,9 @@ Public Class ABCpdfView
         End If
     End Sub
 
-    Private Sub PageNumText_KeyDown(sender As Object, e As KeyEventArgs) Handles PageNumText.KeyDown
-        If (Not IsNumeric(e.KeyCode) And e.KeyCode <> Keys.Back And e.KeyCode <> Keys.Delete) Then
+    Private Sub PageNumText_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PageNumText.KeyPress
+        ' Only KeyPress sees the typed character: digits and control keys such as Back go through.
+        If (Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar)) Then
             e.Handled = True
         End If
     End Sub

@@ -54,10 +54,10 @@ Public Class JobTests
         Run("xdotool", {"key", "--delay", "100"}.Concat(arguments).ToArray()).WaitForExit()
     End Sub
 
-    ' Clears the page box, which stands right of the ＜ button, and types the page.
-    Private Shared Sub TypePage(page As String)
+    ' Clears the page box, which stands right of the ＜ button, and types the keys.
+    Private Shared Sub TypePage(ParamArray page() As String)
         Click("＜", 55, 8)
-        Keys("End", "BackSpace", page)
+        Keys({"End", "BackSpace"}.Concat(page).ToArray())
     End Sub
 
     ' Checks that the TIFF holds all three pages and returns the size of the first.
@@ -106,12 +106,13 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub PageBoxShowsTheTypedPageAndIgnoresOneOutOfRange()
+    Public Sub PageBoxShowsTheTypedPageAndIgnoresOneOutOfRangeAndLetters()
         Start(Pdf)
         TypePage("3")
+        TypePage("x", "2")
         TypePage("9")
         Click("開く")
-        Assert.Equal(3, ExitCode())
+        Assert.Equal(2, ExitCode())
     End Sub
 
     <Fact>
