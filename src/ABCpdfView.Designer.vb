@@ -14,10 +14,10 @@ Partial Class ABCpdfView
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents loadButton As System.Windows.Forms.Button
+    Friend WithEvents backButton As System.Windows.Forms.Button
+    Friend WithEvents openButton As System.Windows.Forms.Button
+    Friend WithEvents outputButton As System.Windows.Forms.Button
     Friend WithEvents prevPageButton As System.Windows.Forms.Button
     Friend WithEvents nextPageButton As System.Windows.Forms.Button
     Friend WithEvents PageNumText As System.Windows.Forms.TextBox
@@ -31,10 +31,10 @@ Partial Class ABCpdfView
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ABCpdfView))
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.loadButton = New System.Windows.Forms.Button()
+        Me.backButton = New System.Windows.Forms.Button()
+        Me.openButton = New System.Windows.Forms.Button()
+        Me.outputButton = New System.Windows.Forms.Button()
         Me.prevPageButton = New System.Windows.Forms.Button()
         Me.nextPageButton = New System.Windows.Forms.Button()
         Me.PageNumText = New System.Windows.Forms.TextBox()
@@ -43,45 +43,45 @@ Partial Class ABCpdfView
         Me.PdfControl1 = New ABCpdfControls.PDFControl()
         Me.SuspendLayout()
         '
-        'Button1
+        'loadButton
         '
-        Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button1.Location = New System.Drawing.Point(7, 381)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(48, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "読込"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.loadButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.loadButton.Location = New System.Drawing.Point(7, 381)
+        Me.loadButton.Name = "loadButton"
+        Me.loadButton.Size = New System.Drawing.Size(48, 23)
+        Me.loadButton.TabIndex = 1
+        Me.loadButton.Text = "読込"
+        Me.loadButton.UseVisualStyleBackColor = True
         '
-        'Button2
+        'backButton
         '
-        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button2.Location = New System.Drawing.Point(115, 380)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(48, 23)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "戻る"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.backButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.backButton.Location = New System.Drawing.Point(115, 380)
+        Me.backButton.Name = "backButton"
+        Me.backButton.Size = New System.Drawing.Size(48, 23)
+        Me.backButton.TabIndex = 2
+        Me.backButton.Text = "戻る"
+        Me.backButton.UseVisualStyleBackColor = True
         '
-        'Button3
+        'openButton
         '
-        Me.Button3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button3.Location = New System.Drawing.Point(61, 380)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(48, 23)
-        Me.Button3.TabIndex = 3
-        Me.Button3.Text = "開く"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.openButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.openButton.Location = New System.Drawing.Point(61, 380)
+        Me.openButton.Name = "openButton"
+        Me.openButton.Size = New System.Drawing.Size(48, 23)
+        Me.openButton.TabIndex = 3
+        Me.openButton.Text = "開く"
+        Me.openButton.UseVisualStyleBackColor = True
         '
-        'Button4
+        'outputButton
         '
-        Me.Button4.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button4.Location = New System.Drawing.Point(61, 380)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(48, 23)
-        Me.Button4.TabIndex = 7
-        Me.Button4.Text = "出力"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.outputButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.outputButton.Location = New System.Drawing.Point(61, 380)
+        Me.outputButton.Name = "outputButton"
+        Me.outputButton.Size = New System.Drawing.Size(48, 23)
+        Me.outputButton.TabIndex = 7
+        Me.outputButton.Text = "出力"
+        Me.outputButton.UseVisualStyleBackColor = True
         '
         'prevPageButton
         '
@@ -155,10 +155,10 @@ Partial Class ABCpdfView
         Me.Controls.Add(Me.PageNumText)
         Me.Controls.Add(Me.nextPageButton)
         Me.Controls.Add(Me.prevPageButton)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.outputButton)
+        Me.Controls.Add(Me.openButton)
+        Me.Controls.Add(Me.backButton)
+        Me.Controls.Add(Me.loadButton)
         Me.Controls.Add(Me.PdfControl1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "ABCpdfView"

@@ -16,23 +16,23 @@ Public Class ABCpdfView
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub loadButton_Click(sender As Object, e As EventArgs) Handles loadButton.Click
         PdfControl1.Open()
         UpdatePageNumberTextBox()
-        Button4.Enabled = True
+        outputButton.Enabled = True
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub backButton_Click(sender As Object, e As EventArgs) Handles backButton.Click
         Environment.Exit(0)
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub openButton_Click(sender As Object, e As EventArgs) Handles openButton.Click
         ' The exit code is the current 1-based page, so the caller can tell a picked page from the
-        ' 0 returned by Button2.
+        ' 0 returned by backButton.
         Environment.Exit(PdfControl1.PageNumber)
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub outputButton_Click(sender As Object, e As EventArgs) Handles outputButton.Click
         PdfControl1.TiffOut2()
         UpdatePageNumberTextBox()
     End Sub
@@ -54,22 +54,22 @@ Public Class ABCpdfView
         'Environment.CommandLine     文字列
         Dim cmdLine() As String = Environment.GetCommandLineArgs()
 
-        Button1.Visible = True  '読込
-        Button2.Visible = True  '×
-        Button3.Visible = False '実行時の終了用ダミーボタン
-        Button4.Visible = True  '出力
-        ' Stays disabled until Button1 opens a file.
-        Button4.Enabled = False
+        loadButton.Visible = True  '読込
+        backButton.Visible = True  '×
+        openButton.Visible = False '実行時の終了用ダミーボタン
+        outputButton.Visible = True  '出力
+        ' Stays disabled until loadButton opens a file.
+        outputButton.Enabled = False
 
         ' GetCommandLineArgs puts the executable first, so a length of 2 means one argument: the
         ' PDF to open for page picking.
         If cmdLine.Length = 2 Then
             '起動時パラメータ 読込ファイル 読込後を表示するモード
             'ファイルを開いた時
-            Button1.Visible = False 'ボタン非表示
-            Button3.Visible = True  'ダミーボタン表示
-            Button4.Visible = False 'ボタン非表示
-            'buttun4で実行したときだけコマンドラインからのトリガーで実行したいのでボタンは非表示に上書きする
+            loadButton.Visible = False 'ボタン非表示
+            openButton.Visible = True  'ダミーボタン表示
+            outputButton.Visible = False 'ボタン非表示
+            'outputButtonで実行したときだけコマンドラインからのトリガーで実行したいのでボタンは非表示に上書きする
             Dim fn As String = cmdLine(1)
             PdfControl1.Open(fn)
             UpdatePageNumberTextBox()
