@@ -70,8 +70,7 @@ Public Class ABCpdfView
             openButton.Visible = True  'ダミーボタン表示
             outputButton.Visible = False 'ボタン非表示
             'outputButtonで実行したときだけコマンドラインからのトリガーで実行したいのでボタンは非表示に上書きする
-            Dim fn As String = cmdLine(1)
-            PdfControl1.Open(fn)
+            PdfControl1.Open(cmdLine(1))
             UpdatePageNumberTextBox()
 
         ElseIf cmdLine.Length = 3 Then
