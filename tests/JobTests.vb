@@ -37,7 +37,7 @@ Public Class JobTests
     ' Waits for the window with the text and returns its id. The program names its X windows
     ' after their texts, as UTF-8 bytes in a Latin-1 property.
     Private Shared Function WaitFor(text As String) As String
-        Dim name As String = Global.System.Text.Encoding.GetEncoding("ISO-8859-1").GetString(Global.System.Text.Encoding.UTF8.GetBytes(text))
+        Dim name As String = System.Text.Encoding.GetEncoding("ISO-8859-1").GetString(System.Text.Encoding.UTF8.GetBytes(text))
         For attempt As Integer = 1 To 150
             Dim window As String = Run("xdotool", "search", "--onlyvisible", "--name", "^" & name & "$").StandardOutput.ReadToEnd().Trim()
             If window <> "" Then Return window
