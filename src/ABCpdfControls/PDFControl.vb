@@ -14,12 +14,13 @@ Namespace ABCpdfControls
 
         Public ReadOnly Property PageCount As Integer
 
-        ' The 1-based page shown; setting it shows that page.
+        ' The 1-based page shown; setting it to another page shows that page.
         Public Property PageNumber As Integer
             Get
                 Return PageNumberValue
             End Get
             Set(value As Integer)
+                If value = PageNumberValue Then Return
                 PageNumberValue = value
                 ShowPage()
             End Set
@@ -41,7 +42,8 @@ Namespace ABCpdfControls
             _PageCount = CInt(Gs("-dNODISPLAY", "--permit-file-read=" & fileName, "-sFile=" & fileName,
                                  "-c", "File (r) file runpdfbegin pdfpagecount = quit"))
             Me.FileName = fileName
-            PageNumber = 1
+            PageNumberValue = 1
+            ShowPage()
         End Sub
 
         ' Writes every page of inFile into one TIFF at outFile: colour, 24-bit, 150 dpi, or with
